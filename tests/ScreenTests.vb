@@ -1,5 +1,3 @@
-Imports System.Windows.Forms.MouseButtons
-
 ''' <summary>
 ''' Each screen opens from the one before it and closes by its back icon.
 ''' </summary>
@@ -43,9 +41,9 @@ Public Class ScreenTests
             Dim shown = Opened(Sub() menu.Button1.PerformClick(),
                 Sub(f)
                     Dim back = CType(f, Form5).PictureBox3
-                    Raise(back, "OnMouseDown", New MouseEventArgs(Left, 1, 5, 5, 0))
+                    Raise(back, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                     held = back.Image.Tag
-                    Raise(back, "OnMouseUp", New MouseEventArgs(Left, 1, 5, 5, 0))
+                    Raise(back, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                     released = back.Image.Tag
                     Tap(back)
                 End Sub, forced)
