@@ -73,13 +73,15 @@ Public Class Form5
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Dim frmBbc As New newsbbc
-        newsbbc.ShowDialog()
+        frmBbc.ShowDialog()
+        frmBbc.Dispose()
 
     End Sub
 
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim frmGoogle As New newsgoogle
-        newsgoogle.ShowDialog()
+        frmGoogle.ShowDialog()
+        frmGoogle.Dispose()
     End Sub
 
     ''' <summary>
@@ -87,12 +89,14 @@ Public Class Form5
     ''' </summary>
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim frmSapo As New newssapo
-        newssapo.ShowDialog()
+        frmSapo.ShowDialog()
+        frmSapo.Dispose()
     End Sub
 
     Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim frmTechnorati As New newstechnorati
-        newstechnorati.ShowDialog()
+        frmTechnorati.ShowDialog()
+        frmTechnorati.Dispose()
     End Sub
 
     ''' <summary>
@@ -101,14 +105,16 @@ Public Class Form5
     Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         Dim frmPhone As New newsppt
-        newsppt.ShowDialog()
+        frmPhone.ShowDialog()
+        frmPhone.Dispose()
 
     End Sub
 
     Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
         Dim frmYahoo As New newsyahoo
-        newsyahoo.ShowDialog()
+        frmYahoo.ShowDialog()
+        frmYahoo.Dispose()
 
     End Sub
 
@@ -154,6 +160,7 @@ Public Class Form5
     ''' </summary>
     Private Sub PictureBox4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         Dim frmAbout As New about
-        about.ShowDialog()
+        frmAbout.ShowDialog()
+        frmAbout.Dispose()
     End Sub
 End Class

@@ -130,6 +130,7 @@ Public Class Programs
     ''' </summary>
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         Dim f As New about
-        about.ShowDialog()
+        f.ShowDialog()
+        f.Dispose()
     End Sub
 End Class

@@ -242,7 +242,8 @@ Public Class radio
     ''' </summary>
     Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
         Dim F As New about
-        about.ShowDialog()
+        F.ShowDialog()
+        F.Dispose()
 
     End Sub
 

@@ -18,6 +18,7 @@ Public Class ScreenTests
             news.Show()
             Dim shown = Opened(Sub() news.Button3.PerformClick())
             Assert.IsType(Of newssapo)(Assert.Single(shown))
+            Assert.True(shown(0).IsDisposed)
         End Using
     End Sub
 
@@ -28,6 +29,7 @@ Public Class ScreenTests
             Dim shown = Opened(Sub() Tap(screen.PictureBox4), Sub(f) Tap(CType(f, about).PictureBox3), forced)
             Assert.IsType(Of about)(Assert.Single(shown))
             Assert.Empty(forced)
+            Assert.True(shown(0).IsDisposed)
         End Using
     End Sub
 
