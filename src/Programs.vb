@@ -11,30 +11,26 @@ Public Class Programs
         ' Process is neither kept nor waited on, so the launched program keeps running while this
         ' form stays open.
         Dim start As New Process()
-        Dim target As String = "\Windows\iexplore.exe"
-        start.StartInfo.FileName = target
+        start.StartInfo.FileName = "\Windows\iexplore.exe"
         start.Start()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim start As New Process()
-        Dim target As String = "\Windows\pword.exe"
-        start.StartInfo.FileName = target
+        start.StartInfo.FileName = "\Windows\pword.exe"
         start.Start()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim start As New Process()
-        Dim target As String = "\Windows\ppt.exe"
-        start.StartInfo.FileName = target
+        start.StartInfo.FileName = "\Windows\ppt.exe"
 
         start.Start()
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Dim start As New Process()
-        Dim target As String = "\Windows\instmsgr.exe"
-        start.StartInfo.FileName = target
+        start.StartInfo.FileName = "\Windows\instmsgr.exe"
 
 
         start.Start()
@@ -43,24 +39,21 @@ Public Class Programs
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Dim start As New Process()
-        Dim target As String = "\Windows\pxl.exe"
-        start.StartInfo.FileName = target
+        start.StartInfo.FileName = "\Windows\pxl.exe"
 
         start.Start()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim start As New Process()
-        Dim target As String = "\Windows\solitare.exe"
-        start.StartInfo.FileName = target
+        start.StartInfo.FileName = "\Windows\solitare.exe"
 
         start.Start()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim start As New Process()
-        Dim target As String = "\Windows\BubbleBreaker.exe"
-        start.StartInfo.FileName = target
+        start.StartInfo.FileName = "\Windows\BubbleBreaker.exe"
 
 
         start.Start()
@@ -68,16 +61,14 @@ Public Class Programs
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim start As New Process()
-        Dim target As String = "\Windows\calc.exe"
-        start.StartInfo.FileName = target
+        start.StartInfo.FileName = "\Windows\calc.exe"
 
         start.Start()
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim start As New Process()
-        Dim target As String = "\Windows\fexplore.exe"
-        start.StartInfo.FileName = target
+        start.StartInfo.FileName = "\Windows\fexplore.exe"
 
         start.Start()
     End Sub
@@ -86,8 +77,7 @@ Public Class Programs
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim start As New Process()
-        Dim target As String = "\Windows\tmail.exe"
-        start.StartInfo.FileName = target
+        start.StartInfo.FileName = "\Windows\tmail.exe"
 
         start.Start()
     End Sub
