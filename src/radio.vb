@@ -215,14 +215,12 @@ Public Class radio
     ''' queued. Windows CE has no drive letters, so the path is rooted at the device root.
     ''' </summary>
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
-        Dim OutLookExe As New Process
+        Dim player As New Process
 
-        Dim PathstoOutlook As String = "\Windows\wmplayer.exe"
-
-        OutLookExe.StartInfo.FileName = PathstoOutlook
+        player.StartInfo.FileName = "\Windows\wmplayer.exe"
 
         ' This call throws if the executable is missing at that path.
-        OutLookExe.Start()
+        player.Start()
     End Sub
 
     ''' <summary>
